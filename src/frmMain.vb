@@ -103,7 +103,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmBases = New frmBases()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             ' Placing the screen inside anaEkran is what lets its size below be taken from the
             ' panel.
@@ -145,7 +145,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmBases = New frmBases()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
                 newForm.txtBaseName.Focus()
@@ -187,7 +187,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmSeries = New frmSeries()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             Me.anaEkran.Controls.Add(newForm)
             newForm.txtBaseName.Focus()
@@ -221,7 +221,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmSeries = New frmSeries()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
                 newForm.txtBaseName.Focus()
@@ -254,7 +254,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmColorSeries = New frmColorSeries()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             Me.anaEkran.Controls.Add(newForm)
             newForm.txtBaseName.Focus()
@@ -288,7 +288,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmColorSeries = New frmColorSeries()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
                 newForm.txtBaseName.Focus()
@@ -320,7 +320,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmComponents = New frmComponents()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             Me.anaEkran.Controls.Add(newForm)
             newForm.txtCode.Focus()
@@ -354,7 +354,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmComponents = New frmComponents()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
                 newForm.txtCode.Focus()
@@ -387,7 +387,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmRecipes = New frmRecipes()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             Me.anaEkran.Controls.Add(newForm)
 
@@ -464,7 +464,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmRecipes = New frmRecipes()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
 
@@ -496,7 +496,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmShowFormula = New frmShowFormula()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             Me.anaEkran.Controls.Add(newForm)
             newForm.cmbBase.Focus()
@@ -530,7 +530,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmShowFormula = New frmShowFormula()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
                 newForm.cmbBase.Focus()
@@ -582,7 +582,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmDatabase = New frmDatabase()
 
-            newForm.MdiParent = Me
+            newForm.TopLevel = False
             newForm.Show()
             Me.anaEkran.Controls.Add(newForm)
 
@@ -615,7 +615,7 @@ Public Class frmMain
             If Not bAcik Then
                 Dim newForm As frmDatabase = New frmDatabase()
 
-                newForm.MdiParent = Me
+                newForm.TopLevel = False
                 newForm.Show()
                 Me.anaEkran.Controls.Add(newForm)
 

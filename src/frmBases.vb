@@ -1,0 +1,3 @@
+Public Class frmBases
+
+End Class

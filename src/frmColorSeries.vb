@@ -1,0 +1,3 @@
+Public Class frmColorSeries
+
+End Class

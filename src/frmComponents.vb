@@ -1,0 +1,3 @@
+Public Class frmComponents
+
+End Class

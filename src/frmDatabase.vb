@@ -1,0 +1,3 @@
+Public Class frmDatabase
+
+End Class

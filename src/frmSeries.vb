@@ -1,0 +1,3 @@
+Public Class frmSeries
+
+End Class
