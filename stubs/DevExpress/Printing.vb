@@ -178,15 +178,20 @@ Namespace DevExpress.XtraPrinting
         Public Property Font As Font = SystemFonts.DefaultFont
         Public Property LineAlignment As BrickAlignment
 
-        ''' <summary>Draws the texts in a band of the font's height at y and returns that height.</summary>
+        ''' <summary>
+        ''' Draws the texts at y, each in its own third of the width (left, centre, right aligned),
+        ''' and returns the height of the tallest.
+        ''' </summary>
         Friend Function Draw(ByVal g As Graphics, ByVal x As Single, ByVal y As Single, ByVal width As Single) As Single
-            Dim height = Font.GetHeight(g) + 4
+            Dim height As Single = 0
             For i As Integer = 0 To Math.Min(Content.Count, 3) - 1
-                Using format As New StringFormat With {.Alignment = CType(i, StringAlignment), .LineAlignment = StringAlignment.Far}
-                    g.DrawString(Content(i).Replace(PreviewLocalizer.PageOfPages, "1 of 1"), Font, Brushes.Black, New RectangleF(x, y, width, height), format)
+                Dim text = Content(i).Replace(PreviewLocalizer.PageOfPages, "1 of 1")
+                Using format As New StringFormat With {.Alignment = CType(i, StringAlignment)}
+                    g.DrawString(text, Font, Brushes.Black, New RectangleF(x + i * width / 3, y, width / 3, 1000), format)
+                    height = Math.Max(height, g.MeasureString(text, Font, CInt(width / 3), format).Height)
                 End Using
             Next
-            Return height
+            Return height + 4
         End Function
     End Class
 
