@@ -103,6 +103,7 @@ Public Class frmMain
         If acikFormSayisi = 0 Then
             Dim newForm As frmBases = New frmBases()
 
+            ' A screen is a child control of anaEkran, not a window of its own.
             newForm.TopLevel = False
             newForm.Show()
             ' Placing the screen inside anaEkran is what lets its size below be taken from the
