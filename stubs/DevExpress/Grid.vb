@@ -104,7 +104,7 @@ Namespace DevExpress.XtraGrid
             If grid IsNot Nothing Then
                 Dim columns = grid.VisibleColumns()
                 For Each column In columns
-                    mList.Columns.Add(grid.CaptionOf(column), column.Width, If(column.DisplayFormat.FormatType = FormatType.Numeric, HorizontalAlignment.Right, HorizontalAlignment.Left))
+                    mList.Columns.Add(grid.CaptionOf(column), column.Width, If(column.IsNumeric, HorizontalAlignment.Right, HorizontalAlignment.Left))
                 Next
                 For Each row In grid.Rows()
                     mList.Items.Add(New ListViewItem(columns.Select(Function(c) grid.CellText(row, c)).ToArray()))
@@ -306,6 +306,13 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property VisibleIndex As Integer
         Public Property Width As Integer = 75
         Friend Property View As GridView
+
+        ''' <summary>Numbers are shown and printed aligned right.</summary>
+        Friend ReadOnly Property IsNumeric As Boolean
+            Get
+                Return DisplayFormat.FormatType = FormatType.Numeric
+            End Get
+        End Property
 
         ''' <summary>A caption set at run time shows at once.</summary>
         Public Property Caption As String

@@ -163,7 +163,7 @@ Namespace DevExpress.XtraPrinting
                 brick.Font = New Font("Tahoma", 9)
                 brick.Rect = New RectangleF(x, y, width, RowHeight)
                 brick.VertAlignment = VertAlignment.Center
-                brick.HorzAlignment = If(columns(i).DisplayFormat.FormatType = FormatType.Numeric, HorzAlignment.Far, HorzAlignment.Near)
+                brick.HorzAlignment = If(columns(i).IsNumeric, HorzAlignment.Far, HorzAlignment.Near)
                 graph.DrawBrick(brick)
                 x += width
                 i += 1
