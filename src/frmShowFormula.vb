@@ -37,9 +37,9 @@ Public Class frmShowFormula
         If StringReader = "YOK" Or StringReader = "ERR" Then
             Amount = "100"
         Else
-            ' The stored text passes through ChangeCommaToSystem and CSng, so text that is not a
-            ' number raises an exception here during load.
-            Amount = CStr(CSng(ChangeCommaToSystem(StringReader)))
+            ' The stored text always has a decimal point (ChangeComma), so Val reads it in any
+            ' culture; an amount that was left empty or unfinished, such as ".", reads as 0.
+            Amount = CStr(CSng(Val(StringReader)))
         End If
         StringReader = ReadRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefUnit", RegResult)
         If StringReader = "YOK" Or StringReader = "ERR" Then
@@ -75,8 +75,8 @@ Public Class frmShowFormula
             cmbGroup.SelectedIndex = 0
         End If
         ' Formula numbers depend on base, serie and group together, so the list is built once all
-        ' three are selected.
-        AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
+        ' three are selected. A base without series has no formula numbers.
+        If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
                                    CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
                                    CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
         If cmbNo.Properties.Items.Count > 0 Then
@@ -100,7 +100,7 @@ Public Class frmShowFormula
             ' Clearing the table keeps the grid from showing a formula that no longer matches the
             ' selection.
             dsRecipe.Rows.Clear()
-            AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
+            If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
                            CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
                            CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
             If cmbNo.Properties.Items.Count > 0 Then
@@ -132,7 +132,7 @@ Public Class frmShowFormula
         If Not frmLoading Then
             dsRecipe.Rows.Clear()
 
-            AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
+            If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
                CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
                CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
             If cmbNo.Properties.Items.Count > 0 Then
@@ -168,7 +168,7 @@ Public Class frmShowFormula
             reader.BeginEdit()
             ' Example: a 12.5 share of a 200 batch gives 12.5 * 200 / 100 = 25. In Liters with
             ' density 1.25, this becomes 25 / 1.25 = 20.
-            Amount = ChangeCommaToSystem(txtAmount.Text)
+            Amount = Val(ChangeComma(txtAmount.Text))
             Quantity = ChangeCommaToSystem(reader.Item(2).ToString)
             Density = ChangeCommaToSystem(reader.Item(4).ToString)
             If cmbUnit.SelectedIndex = 2 Then
@@ -255,11 +255,11 @@ Public Class frmShowFormula
             aktifForm = acikForm(acikFormSayisi)
             acikForm(acikFormSayisi).Show()
         End If
-        ' End stops the application at once, so the last amount and unit must be written before it
-        ' runs.
+        ' This screen then closes; with no other form open, End stops the application at once, so
+        ' the last amount and unit must be written before it runs.
         WriteRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefAmount", ChangeComma(txtAmount.Text))
         WriteRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefUnit", CStr(cmbUnit.SelectedIndex))
-        End
+        If acikFormSayisi > 0 Then Me.Close() Else End
     End Sub
 
     Private Sub cmdShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShow.Click

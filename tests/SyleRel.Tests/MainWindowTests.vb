@@ -37,6 +37,14 @@ Public Class MainWindowTests
             Assert.Equal({recipes}, screens.Where(Function(f) f.Visible).ToArray())
             Assert.All(screens, Sub(f) Assert.Same(main.anaEkran, f.Parent))
             Assert.Equal(main.anaEkran.Size, recipes.Size)
+
+            ClickButton(main, "cmdSearch")
+            Dim lookup = CType(aktifForm, frmShowFormula)
+            lookup.cmdClose.PerformClick()
+            Assert.True(lookup.IsDisposed)
+            Assert.Equal(2, acikFormSayisi)
+            Assert.Same(recipes, aktifForm)
+            Assert.True(recipes.Visible)
         End Using
     End Sub
 

@@ -10,22 +10,34 @@ Public Class ShowFormulaTests
 
     <Fact>
     Public Sub ListsAreFilledAtLoadAndFollowTheChosenBaseAndGroup()
+        Execute("INSERT INTO Bases VALUES (3, 'A-No-Series')")
         Using main As frmMain = StartMain()
             Dim screen = CType(aktifForm, frmShowFormula)
             Assert.Equal({0, 1, 2, 3}, {screen.cmbBase, screen.cmbSerie, screen.cmbGroup, screen.cmbNo}.Select(Function(c) screen.TableLayoutPanel2.GetPositionFromControl(c).Column).ToArray())
-            Assert.Equal({"B-One", "B-Two"}, Texts(screen.cmbBase))
+            Assert.Equal({"A-No-Series", "B-One", "B-Two"}, Texts(screen.cmbBase))
+            Assert.Empty(Texts(screen.cmbSerie))
+            Assert.False(screen.cmdShow.Visible)
+
+            screen.cmbBase.SelectedIndex = 1
             Assert.Equal({"S-A", "S-B"}, Texts(screen.cmbSerie))
             Assert.Equal({"G1", "G2"}, Texts(screen.cmbGroup))
             Assert.Equal({"100"}, Texts(screen.cmbNo))
             Assert.True(screen.cmdShow.Visible)
 
-            screen.cmbBase.SelectedIndex = 1
+            screen.cmbBase.SelectedIndex = 2
             Assert.Equal({"S-C"}, Texts(screen.cmbSerie))
             Assert.Equal({"200"}, Texts(screen.cmbNo))
 
             screen.cmbGroup.SelectedIndex = 1
             Assert.Empty(Texts(screen.cmbNo))
             Assert.False(screen.cmdShow.Visible)
+
+            screen.cmbBase.SelectedIndex = 0
+            Assert.Empty(Texts(screen.cmbSerie))
+            Assert.Empty(Texts(screen.cmbNo))
+            Assert.False(screen.cmdShow.Visible)
+            screen.cmbGroup.SelectedIndex = 0
+            Assert.Empty(Texts(screen.cmbNo))
         End Using
     End Sub
 
@@ -42,6 +54,9 @@ Public Class ShowFormulaTests
             screen.cmbUnit.SelectedIndex = 2
             Assert.Equal("Total Liters", screen.colKgs.Caption)
             Assert.Equal({96.0!, 100.0!}, Totals(screen))
+
+            screen.txtAmount.Text = ""
+            Assert.Equal({0.0!, 0.0!}, Totals(screen))
 
             screen.cmbBase.SelectedIndex = 1
             Assert.Equal(0, screen.dsRecipe.Rows.Count)
@@ -65,6 +80,12 @@ Public Class ShowFormulaTests
             Assert.Equal(CStr(12.5!), screen.txtAmount.Text)
             Assert.Equal(1, screen.cmbUnit.SelectedIndex)
             Assert.Equal("Total Kgs", screen.colKgs.Caption)
+            screen.txtAmount.Text = ""
+            screen.cmdShow.PerformClick()
+        End Using
+
+        Using main As frmMain = StartMain()
+            Assert.Equal("0", CType(aktifForm, frmShowFormula).txtAmount.Text)
         End Using
     End Sub
 
