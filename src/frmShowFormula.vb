@@ -65,7 +65,7 @@ Public Class frmShowFormula
         AddBasesToCombo(cmbBase)
         If cmbBase.Properties.Items.Count > 0 Then
             cmbBase.SelectedIndex = 0
-            AddRelatedSeriesToCombo(cmbSerie, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value)
+            AddRelatedSeriesToCombo(cmbSerie, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value)
             If cmbSerie.Properties.Items.Count > 0 Then
                 cmbSerie.SelectedIndex = 0
             End If
@@ -76,9 +76,9 @@ Public Class frmShowFormula
         End If
         ' Formula numbers depend on base, serie and group together, so the list is built once all
         ' three are selected. A base without series has no formula numbers.
-        If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
-                                   CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
-                                   CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
+        If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value.ToString, _
+                                   cmbSerie.Properties.Items(cmbSerie.SelectedIndex).Value.ToString, _
+                                   cmbGroup.Properties.Items(cmbGroup.SelectedIndex).Value.ToString)
         If cmbNo.Properties.Items.Count > 0 Then
             Me.cmbNo.SelectedIndex = 0
             cmdShow.Visible = True
@@ -93,16 +93,16 @@ Public Class frmShowFormula
 
     Private Sub cmbBase_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbBase.SelectedIndexChanged
         If Not frmLoading Then
-            AddRelatedSeriesToCombo(cmbSerie, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value)
+            AddRelatedSeriesToCombo(cmbSerie, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value)
             If cmbSerie.Properties.Items.Count > 0 Then
                 cmbSerie.SelectedIndex = 0
             End If
             ' Clearing the table keeps the grid from showing a formula that no longer matches the
             ' selection.
             dsRecipe.Rows.Clear()
-            If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
-                           CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
-                           CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
+            If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value.ToString, _
+                           cmbSerie.Properties.Items(cmbSerie.SelectedIndex).Value.ToString, _
+                           cmbGroup.Properties.Items(cmbGroup.SelectedIndex).Value.ToString)
             If cmbNo.Properties.Items.Count > 0 Then
                 Me.cmbNo.SelectedIndex = 0
                 cmdShow.Visible = True
@@ -116,9 +116,9 @@ Public Class frmShowFormula
     Private Sub cmbSerie_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbSerie.SelectedIndexChanged
         If Not frmLoading Then
             dsRecipe.Rows.Clear()
-            AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
-                           CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
-                           CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
+            AddRelatedFormulaNoToCombo(cmbNo, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value.ToString, _
+                           cmbSerie.Properties.Items(cmbSerie.SelectedIndex).Value.ToString, _
+                           cmbGroup.Properties.Items(cmbGroup.SelectedIndex).Value.ToString)
             If cmbNo.Properties.Items.Count > 0 Then
                 Me.cmbNo.SelectedIndex = 0
                 cmdShow.Visible = True
@@ -132,9 +132,9 @@ Public Class frmShowFormula
         If Not frmLoading Then
             dsRecipe.Rows.Clear()
 
-            If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString, _
-               CType(cmbSerie.Properties.Items(cmbSerie.SelectedIndex), ComboBoxItem).Value.ToString, _
-               CType(cmbGroup.Properties.Items(cmbGroup.SelectedIndex), ComboBoxItem).Value.ToString)
+            If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value.ToString, _
+               cmbSerie.Properties.Items(cmbSerie.SelectedIndex).Value.ToString, _
+               cmbGroup.Properties.Items(cmbGroup.SelectedIndex).Value.ToString)
             If cmbNo.Properties.Items.Count > 0 Then
                 Me.cmbNo.SelectedIndex = 0
                 cmdShow.Visible = True
@@ -264,7 +264,7 @@ Public Class frmShowFormula
 
     Private Sub cmdShow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdShow.Click
         Cursor = Cursors.WaitCursor
-        ShowRecipeToGrid(CType(cmbNo.Properties.Items(cmbNo.SelectedIndex), ComboBoxItem).Value.ToString, dsRecipe, CType(cmbBase.Properties.Items(cmbBase.SelectedIndex), ComboBoxItem).Value.ToString)
+        ShowRecipeToGrid(cmbNo.Properties.Items(cmbNo.SelectedIndex).Value.ToString, dsRecipe, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value.ToString)
         RecalculateTotal()
         ' The settings are also saved here, so they persist even if the application is not closed
         ' through Exit.
@@ -301,10 +301,10 @@ Public Class frmShowFormula
 
         ' The preview window is configured before CreateDocument and ShowRibbonPreviewDialog use
         ' it.
-        CType(composLink.PrintingSystem.PreviewRibbonFormEx, System.Windows.Forms.Form).ShowInTaskbar = False
-        CType(composLink.PrintingSystem.PreviewRibbonFormEx, System.Windows.Forms.Form).MinimizeBox = False
-        CType(composLink.PrintingSystem.PreviewRibbonFormEx, System.Windows.Forms.Form).WindowState = System.Windows.Forms.FormWindowState.Maximized
-        CType(composLink.PrintingSystem.PreviewRibbonFormEx, DevExpress.XtraEditors.XtraForm).Text = Me.Text & "Show Formula - Print Preview"
+        composLink.PrintingSystem.PreviewRibbonFormEx.ShowInTaskbar = False
+        composLink.PrintingSystem.PreviewRibbonFormEx.MinimizeBox = False
+        composLink.PrintingSystem.PreviewRibbonFormEx.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        composLink.PrintingSystem.PreviewRibbonFormEx.Text = Me.Text & "Show Formula - Print Preview"
 
         AddHandler composLink.CreateMarginalHeaderArea, AddressOf mdProcedures.composLink_CreateMarginalHeaderArea
 

@@ -69,24 +69,15 @@ End Namespace
 
 Namespace DevExpress.XtraEditors.Controls
 
-    Public Class ComboBoxItem
-        Public Sub New(ByVal value As Object)
-            Me.Value = value
-        End Sub
-
-        Public Property Value As Object
-    End Class
-
     Public Class ImageComboBoxItem
-        Inherits ComboBoxItem
-
         Public Sub New(ByVal description As String, ByVal value As Object, ByVal imageIndex As Integer)
-            MyBase.New(value)
             Me.Description = description
+            Me.Value = value
             Me.ImageIndex = imageIndex
         End Sub
 
         Public Property Description As String
+        Public Property Value As Object
         Public Property ImageIndex As Integer
 
         Public Overrides Function ToString() As String
