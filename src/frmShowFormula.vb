@@ -30,24 +30,23 @@ Public Class frmShowFormula
 
         Dim Unit As Integer
         Dim Amount As String
-        Dim RegResult As Object
-        Dim StringReader As String = ReadRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefAmount", RegResult)
+        Dim StoredValue As String = ReadRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefAmount", Nothing)
         ' Either of these return values means no stored setting, so the defaults are an amount of
         ' 100 and unit index 0.
-        If StringReader = "YOK" Or StringReader = "ERR" Then
+        If StoredValue = "YOK" Or StoredValue = "ERR" Then
             Amount = "100"
         Else
             ' The stored text always has a decimal point (ChangeComma), so Val reads it in any
             ' culture; an amount that was left empty or unfinished, such as ".", reads as 0.
-            Amount = CStr(CSng(Val(StringReader)))
+            Amount = CStr(CSng(Val(StoredValue)))
         End If
-        StringReader = ReadRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefUnit", RegResult)
-        If StringReader = "YOK" Or StringReader = "ERR" Then
+        StoredValue = ReadRegistry(Registry.CurrentUser, "Software\Jalviren\Galdeza", "DefUnit", Nothing)
+        If StoredValue = "YOK" Or StoredValue = "ERR" Then
             Unit = 0
         Else
             ' This is a SelectedIndex into cmbUnit, so it is applied only after the four unit
             ' items are added below.
-            Unit = CInt(StringReader)
+            Unit = CInt(StoredValue)
         End If
 
         txtAmount.Text = Amount
@@ -164,13 +163,13 @@ Public Class frmShowFormula
         ' Columns are read by position: 2 is Amount (the percent share), 3 is Kgs (the result) and
         ' 4 is Density. Reordering the DataColumns in the designer changes which value is read or
         ' written.
-        For Each reader As DataRow In dsRecipe.Rows
-            reader.BeginEdit()
+        For Each row As DataRow In dsRecipe.Rows
+            row.BeginEdit()
             ' Example: a 12.5 share of a 200 batch gives 12.5 * 200 / 100 = 25. In Liters with
             ' density 1.25, this becomes 25 / 1.25 = 20.
             Amount = Val(ChangeComma(txtAmount.Text))
-            Quantity = ChangeCommaToSystem(reader.Item(2).ToString)
-            Density = ChangeCommaToSystem(reader.Item(4).ToString)
+            Quantity = ChangeCommaToSystem(row.Item(2).ToString)
+            Density = ChangeCommaToSystem(row.Item(4).ToString)
             If cmbUnit.SelectedIndex = 2 Then
                 Kgs = (Quantity * Amount / 100)
                 ' Only the Liters index divides by density. A density of zero gives infinity with
@@ -181,8 +180,8 @@ Public Class frmShowFormula
             Else
                 Kgs = (Quantity * Amount / 100)
             End If
-            reader.Item(3) = Kgs
-            reader.EndEdit()
+            row.Item(3) = Kgs
+            row.EndEdit()
         Next
 
         ' Commits the edits so the rows stay Unchanged; RowChanged has already fired for each
