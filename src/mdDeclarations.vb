@@ -3,7 +3,7 @@
 ''' </summary>
 Module mdDeclarations
 
-#Region "Aktif formlarýn dizisi"
+#Region "Aktif formların dizisi"
     ''' <summary>
     ''' acikForm(1) allocates two slots, indices 0 and 1; the open-window count is kept separately
     ''' in acikFormSayisi.
@@ -25,11 +25,11 @@ Module mdDeclarations
     Public strLogoFile As String
 #End Region
 
-#Region "Aktif hata varmý"
+#Region "Aktif hata varmı"
     Public cmError As Boolean
 #End Region
 
-#Region "Rakam yapýþtýrma form"
+#Region "Rakam yapıştırma form"
     Public rcpNewRow As Boolean
     Public rcpOKpressed As Boolean
     Public rcpCompID As Long
