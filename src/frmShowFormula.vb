@@ -61,18 +61,7 @@ Public Class frmShowFormula
         ' loading.
         cmbUnit.SelectedIndex = Unit
 
-        AddBasesToCombo(cmbBase)
-        If cmbBase.Properties.Items.Count > 0 Then
-            cmbBase.SelectedIndex = 0
-            AddRelatedSeriesToCombo(cmbSerie, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value)
-            If cmbSerie.Properties.Items.Count > 0 Then
-                cmbSerie.SelectedIndex = 0
-            End If
-        End If
-        AddColorSeriesToCombo(cmbGroup)
-        If cmbGroup.Properties.Items.Count > 0 Then
-            cmbGroup.SelectedIndex = 0
-        End If
+        UpdateScreenInfos(cmbBase, cmbSerie, cmbGroup)
         ' Formula numbers depend on base, serie and group together, so the list is built once all
         ' three are selected. A base without series has no formula numbers.
         If cmbSerie.SelectedIndex < 0 Then cmbNo.Properties.Items.Clear() Else AddRelatedFormulaNoToCombo(cmbNo, cmbBase.Properties.Items(cmbBase.SelectedIndex).Value.ToString, _

@@ -132,8 +132,9 @@ Module mdProcedures
         Next
     End Sub
 
-    ''' <summary>Refills the formulas screen's lists: every base, the series of the first base and
-    ''' every colour group, each with its first entry chosen.</summary>
+    ''' <summary>Refills the base, serie and colour group lists of the formulas and lookup screens:
+    ''' every base, the series of the first base and every colour group, each with its first entry
+    ''' chosen.</summary>
     Public Sub UpdateScreenInfos(ByVal cmbBase As ImageComboBoxEdit, ByVal cmbSeries As ImageComboBoxEdit, ByVal cmbColor As ImageComboBoxEdit)
         AddBasesToCombo(cmbBase)
         If cmbBase.Properties.Items.Count > 0 Then
